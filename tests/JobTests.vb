@@ -53,6 +53,8 @@ Public Class JobTests
         For Each open In Application.OpenForms.Cast(Of Form)().ToList()
             open.Dispose()
         Next
+        'Handles what closing the forms left pending, which would otherwise end the next test's message box at once.
+        Application.DoEvents()
         For Each copy In Started.Where(Function(p) Not p.HasExited)
             copy.Kill()
         Next
