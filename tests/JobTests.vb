@@ -32,7 +32,7 @@ Public Class JobTests
     End Function
 
     ''' <summary>
-    ''' Answers each message box that opens: records its text and closes it.
+    ''' Answers each message box that opens: records its text (kept by Mono's message box in msgbox_text) and closes it.
     ''' </summary>
     Private Sub AnswerMessages()
         AddHandler Answerer.Tick, Sub()
