@@ -15,7 +15,11 @@ Public Class Form1
         Dim AllProcesses() As Process = System.Diagnostics.Process.GetProcesses
         Dim P As Process
         For Each P In AllProcesses
-            ListBox1.Items.Add(P.ProcessName)
+            Try
+                ListBox1.Items.Add(P.ProcessName)
+            Catch ex As InvalidOperationException
+                ' The process ended after the list was taken.
+            End Try
         Next
     End Sub
     ''' <summary>
@@ -26,19 +30,25 @@ Public Class Form1
         If ListBox1.SelectedItem = "" Then
             MsgBox("There Is No Item Selected Please Try Again")
         Else
-            ' Any exception ends the loop. Processes already killed stay ended, and the list is
-            ' not refreshed.
+            ' A process that can't be ended is reported with the reason and the rest are still tried; one that
+            ' ended after the list was taken is passed over. The list is then refreshed.
             Try
                 Dim AllProcesses() As Process = System.Diagnostics.Process.GetProcesses
                 Dim P As Process
                     Dim i As Integer
+                Dim Failures As String = ""
                 For i = 0 To AllProcesses.Length - 1
                     P = AllProcesses(i)
-                    If P.ProcessName = ListBox1.SelectedItem Then
-                        P.Kill()
-                    End If
+                    Try
+                        If P.ProcessName = ListBox1.SelectedItem Then
+                            P.Kill()
+                        End If
+                    Catch ex As InvalidOperationException
+                    Catch ex As Exception
+                        Failures &= vbNewLine & ex.Message
+                    End Try
                 Next
-                MsgBox("Process Killed")
+                If Failures = "" Then MsgBox("Process Killed") Else MsgBox("Failed" & Failures)
                     Call GetProcesses()
             Catch ex As Exception
                 MsgBox("Failed")

@@ -14,11 +14,36 @@ Public Class JobTests
     Private ReadOnly Answerer As New Timer With {.Interval = 100}
 
     ''' <summary>
-    ''' Starts a copy of /bin/sleep under a name that nothing else on the machine has.
+    ''' Starts a copy of /bin/sleep under a name that nothing else on the machine has; as another user (65533) through
+    ''' a shell that waits for it, so that Mono lists it under that name and the copy is reaped once it ends.
     ''' </summary>
-    Private Sub StartCopy()
+    Private Sub StartCopy(Optional asOtherUser As Boolean = False)
         If Not File.Exists(CopyPath) Then Process.Start("cp", "/bin/sleep " & CopyPath).WaitForExit()
-        Started.Add(Process.Start(CopyPath, "300"))
+        If Not asOtherUser Then
+            Started.Add(Process.Start(CopyPath, "300"))
+        Else
+            Dim shell = Process.Start(New ProcessStartInfo("sh", "-c ""setpriv --reuid=65533 --regid=65533 --clear-groups " & CopyPath & " 300 & echo $!; wait""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Started.Add(Process.GetProcessById(shell.StandardOutput.ReadLine()))
+        End If
+    End Sub
+
+    <Runtime.InteropServices.DllImport("libc")>
+    Private Shared Function capget(header As Integer(), data As Integer()) As Integer
+    End Function
+
+    <Runtime.InteropServices.DllImport("libc")>
+    Private Shared Function capset(header As Integer(), data As Integer()) As Integer
+    End Function
+
+    ''' <summary>
+    ''' Takes from this thread, or gives back, the right to end other users' processes (CAP_KILL, bit 5).
+    ''' </summary>
+    Private Shared Sub SetRightToKillOthers(allowed As Boolean)
+        Dim header = {&H20080522, 0}
+        Dim data(5) As Integer
+        capget(header, data)
+        data(0) = If(allowed, data(0) Or 32, data(0) And Not 32)
+        capset(header, data)
     End Sub
 
     Private Function OpenForm1() As Form1
@@ -97,6 +122,16 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub RefreshPassesOverProcessesThatEndWhileTheListIsRead()
+        Dim main = OpenForm1()
+        Started.Add(Process.Start("sh", "-c ""while :; do /bin/true; done"""))
+        For count = 1 To 50
+            main.Button1.PerformClick()
+        Next
+        Assert.NotEmpty(main.ListBox1.Items)
+    End Sub
+
+    <Fact>
     Public Sub KillEndsEveryCopyOfTheSelectedNameOrAsksForASelection()
         StartCopy()
         StartCopy()
@@ -110,6 +145,25 @@ Public Class JobTests
         Assert.Equal("Process Killed", Messages.Last())
         Assert.All(Started, Sub(copy) Assert.True(copy.WaitForExit(5000)))
         Assert.Equal(0, Rows(main))
+    End Sub
+
+    <Fact>
+    Public Sub KillEndsTheOtherCopiesAndSaysWhyWhenOneCannotBeEnded()
+        StartCopy(asOtherUser:=True)
+        StartCopy()
+        Dim main = OpenForm1()
+        AnswerMessages()
+        main.ListBox1.SelectedItem = Path.GetFileName(CopyPath)
+        SetRightToKillOthers(False)
+        Try
+            main.Button2.PerformClick()
+        Finally
+            SetRightToKillOthers(True)
+        End Try
+        Assert.StartsWith("Failed" & vbNewLine, Messages.Single())
+        Assert.True(Started(1).WaitForExit(5000))
+        Assert.False(Started(0).HasExited)
+        Assert.Equal(1, Rows(main))
     End Sub
 
     <Fact>
