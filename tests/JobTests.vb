@@ -23,7 +23,12 @@ Public Class JobTests
             Started.Add(Process.Start(CopyPath, "300"))
         Else
             Dim shell = Process.Start(New ProcessStartInfo("sh", "-c ""setpriv --reuid=65533 --regid=65533 --clear-groups " & CopyPath & " 300 & echo $!; wait""") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Started.Add(Process.GetProcessById(shell.StandardOutput.ReadLine()))
+            Dim id = shell.StandardOutput.ReadLine()
+            'Mono names the copy by its full path if it first looks at it before setpriv has become the copy.
+            While Not File.ReadAllText("/proc/" & id & "/cmdline").StartsWith(CopyPath)
+                Threading.Thread.Sleep(10)
+            End While
+            Started.Add(Process.GetProcessById(id))
         End If
     End Sub
 
