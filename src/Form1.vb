@@ -35,7 +35,7 @@ Public Class Form1
             Try
                 Dim AllProcesses() As Process = System.Diagnostics.Process.GetProcesses
                 Dim P As Process
-                    Dim i As Integer
+                Dim i As Integer
                 Dim Failures As String = ""
                 For i = 0 To AllProcesses.Length - 1
                     P = AllProcesses(i)
@@ -49,11 +49,11 @@ Public Class Form1
                     End Try
                 Next
                 If Failures = "" Then MsgBox("Process Killed") Else MsgBox("Failed" & Failures)
-                    Call GetProcesses()
+                Call GetProcesses()
             Catch ex As Exception
                 MsgBox("Failed")
-                    End Try
-                End If
+            End Try
+        End If
 
 
     End Sub
@@ -74,6 +74,6 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-     Call About_Task_Manager_X10.Show()
+        Call About_Task_Manager_X10.Show()
     End Sub
 End Class
